@@ -25,7 +25,7 @@ Public Class FormDriver
     End Function
 
     ' Clicks the button; a file dialog that opens gets fileName in its file-name box and is
-    ' accepted, a message box gets OK. Returns the captions of the boxes answered, dialogs first.
+    ' accepted, a message box gets OK. Returns the captions of the boxes answered, in the order they opened.
     Public Function Click(button As String, Optional fileName As String = Nothing) As List(Of String)
         Dim answered As New List(Of String)
         Dim timer As New Timer With {.Interval = 50}
