@@ -362,7 +362,7 @@ Public Class Form1
             SaveFileDialog1.OverwritePrompt = True
             SaveFileDialog1.FileName = "*.SCAD"
             SaveFileDialog1.Filter = "OpenSCAD File | *.SCAD |All Files| *.*"
-            SaveFileDialog1.DefaultExt = "CFG"
+            SaveFileDialog1.DefaultExt = "SCAD"
             SaveFileDialog1.AddExtension = True
             If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
                 OFID = SaveFileDialog1.FileName
@@ -598,12 +598,11 @@ Public Class Form1
                                 ' first sash's horizontal mullions follow the raise.
                                 Dim NextVerticalMullionSpaceRight As Integer = 1
 
-                                ThisMullionYOrigin = ThisSashOpeningYOrigin
-                                ' Sashes after the first also start their horizontal mullion steps
-                                ' one mullion width lower.
+                                ' Every sash starts its horizontal mullion steps one mullion width
+                                ' below the opening, so the first step ends at the top of the first pane.
+                                ThisMullionYOrigin = ThisSashOpeningYOrigin - MullionWidth
                                 If IDY > 1 Then
                                     NextVerticalMullionSpaceRight = 0
-                                    ThisMullionYOrigin = ThisMullionYOrigin - MullionWidth
                                 End If
                                 LowerSashOffset = LowerSashRaisedBy
 
