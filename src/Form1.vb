@@ -6,9 +6,9 @@ Public Class Form1
     Dim Version As String = "Version 0.06  22JUL22"
     Public thisdate As Date = Today
     ''' <summary>
-    ''' Same as vbCrLf; it separates the status lines appended to Notes.
+    ''' Separates the status lines appended to Notes.
     ''' </summary>
-    Public crlf As String = Chr(13) + Chr(10)
+    Public crlf As String = vbCrLf
     Dim SubstrateThickness As Decimal
     Dim ErrorFlag As Boolean
     Dim OFID As String
@@ -395,7 +395,7 @@ Public Class Form1
                 PrintLine(1, "//" + "Lower Pediment Thickness = " + CStr(LowerPedimentThickness))
                 PrintLine(1, "//" + "Lower Sash Raised By = " + CStr(LowerSashRaisedBy))
                 PrintLine(1, "//" + "Include Window Collar = " + CStr(IncludeWindowCollar))
-                PrintLine(1, "//" + "Upper Pediment Type = " + CStr(UpperPedimentType))
+                PrintLine(1, "//" + "Upper Pediment Type = " + UpperPedimentType)
                 PrintLine(1, "//" + "Wall Thickness = " + CStr(WallThickness))
                 PrintLine(1, "//" + "Window Unit Thickness = " + CStr(UnitThickness))
                 PrintLine(1, "//" + "Shutter Width = " + CStr(ShutterWidth))
@@ -586,10 +586,10 @@ Public Class Form1
                                 ' Each step covers one pane plus one mullion. With the defaults
                                 ' the sash opening is 6.0 wide, so one 0.6 mullion gives (6.0 -
                                 ' 0.6) / 2 + 0.6 = 3.3.
-                                HorizontalSpaceBetweenSashes = CDec((ThisSashOpeningXSize - NumberOfVerticalMullionsPerSash * MullionWidth) / (NumberOfVerticalMullionsPerSash + 1)) + MullionWidth
+                                HorizontalSpaceBetweenSashes = (ThisSashOpeningXSize - NumberOfVerticalMullionsPerSash * MullionWidth) / (NumberOfVerticalMullionsPerSash + 1) + MullionWidth
                                 ' Same rule vertically: a default opening 11.0 high with one
                                 ' mullion gives (11.0 - 0.6) / 2 + 0.6 = 5.8.
-                                VerticalSpaceBetweenSashes = CDec((ThisSashOpeningYSize - NumberOfHorizontalMullionsPerSash * MullionWidth) / (NumberOfHorizontalMullionsPerSash + 1)) + MullionWidth
+                                VerticalSpaceBetweenSashes = (ThisSashOpeningYSize - NumberOfHorizontalMullionsPerSash * MullionWidth) / (NumberOfHorizontalMullionsPerSash + 1) + MullionWidth
 
                                 Dim ThisMullionXOrigin As Decimal
                                 Dim ThisMullionYOrigin As Decimal
