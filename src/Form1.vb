@@ -277,15 +277,15 @@ Public Class Form1
         Dim UnitHorizontalOrigin As Decimal
         Dim UnitVerticalOrigin As Decimal
         Dim UnitWidthAccumulator As Decimal
-        Dim UnitFrameOinset As Decimal
+        Dim UnitFrameInset As Decimal
         Dim UnitThickness As Decimal
-        Dim TotalUnitWith As Decimal
+        Dim TotalUnitWidth As Decimal
         Dim FirstAvailableUnitSpace As Decimal
         Dim AvailableNonFrameSpace As Decimal
         Dim UnitNonFrameSpace As Decimal
 
         If IsNumeric(TextBox23.Text) = True Then
-            UnitFrameOinset = CDec(TextBox23.Text)
+            UnitFrameInset = CDec(TextBox23.Text)
         Else
             MsgBox("ERROR: Window Unit Frame Width value is not numeric.")
             ERRORFLAG = True
@@ -293,7 +293,7 @@ Public Class Form1
         End If
 
 
-        Dim UnitHorizontalCenter As Decimal
+        Dim SashAreaYOrigin As Decimal
         Dim UnitVerticalCenter As Decimal
 
 
@@ -343,15 +343,15 @@ Public Class Form1
         Dim TotalSpaceMinusFrameAvailableHorizontalSpace As Decimal
         Dim TotalSpaceMinusFrameAvailableVerticalSpace As Decimal
 
-        Dim HorizontalSpaceBetweenSashes As Decimal
-        Dim VerticalSpaceBetweenSashes As Decimal
+        Dim VerticalMullionSpacing As Decimal
+        Dim HorizontalMullionSpacing As Decimal
         Dim LowerSashOffset As Decimal
 
         Dim ZOffset As Decimal
         Dim RowNumberZOffset As Decimal
 
         Dim WindowUnitTotalVerticalSpace As Decimal
-        Dim WindowUnitTotalVerticalSpaceSpaceUsed As Decimal
+        Dim WindowUnitTotalVerticalSpaceUsed As Decimal
         Dim WindowUnitTotalVerticalSpaceAvailable As Decimal
 
         '******************* END DECLARATIONS *********************************
@@ -505,21 +505,19 @@ Public Class Form1
                         End If
 
                         ' Each unit is a hollow rectangle: the outer block minus one inset by
-                        ' UnitFrameOinset. The defaults give 8.5 by 13.5 outside and 7.5 by 12.5
+                        ' UnitFrameInset. The defaults give 8.5 by 13.5 outside and 7.5 by 12.5
                         ' inside.
                         PrintLine(1, "translate ([" + CStr(FirstAvailableUnitSpace) + ", " + CStr(UnitVerticalOrigin) + ", 0])")
                         PrintLine(1, "cube([" + CStr(UnitWidth) + ", " + CStr(WindowUnitTotalVerticalSpace) + ", " + CStr(UnitThickness) + "]);  ")
-                        PrintLine(1, "translate ([" + CStr(FirstAvailableUnitSpace + UnitFrameOinset) + ", " + CStr(UnitVerticalOrigin + UnitFrameOinset) + ", 0])")
-                        PrintLine(1, "cube([" + CStr(UnitWidth - 2 * UnitFrameOinset) + ", " + CStr((WindowOpeningHeight - 2 * WindowFrameWidth) - 2 * UnitFrameOinset) + ", " + CStr(UnitThickness) + "]);")
+                        PrintLine(1, "translate ([" + CStr(FirstAvailableUnitSpace + UnitFrameInset) + ", " + CStr(UnitVerticalOrigin + UnitFrameInset) + ", 0])")
+                        PrintLine(1, "cube([" + CStr(UnitWidth - 2 * UnitFrameInset) + ", " + CStr((WindowOpeningHeight - 2 * WindowFrameWidth) - 2 * UnitFrameInset) + ", " + CStr(UnitThickness) + "]);")
 
                         PrintLine(1, "}")
 
-                        ThisSashXOrigin = FirstAvailableUnitSpace + UnitFrameOinset
-                        ' UnitHorizontalCenter holds the Y origin of the sash area here, built
-                        ' from the vertical origin plus the inset.
-                        UnitHorizontalCenter = UnitVerticalOrigin + UnitFrameOinset
-                        ThisSashXSize = UnitWidth - 2 * UnitFrameOinset
-                        ThisSashYSize = (WindowOpeningHeight - 2 * WindowFrameWidth) - 2 * UnitFrameOinset
+                        ThisSashXOrigin = FirstAvailableUnitSpace + UnitFrameInset
+                        SashAreaYOrigin = UnitVerticalOrigin + UnitFrameInset
+                        ThisSashXSize = UnitWidth - 2 * UnitFrameInset
+                        ThisSashYSize = (WindowOpeningHeight - 2 * WindowFrameWidth) - 2 * UnitFrameInset
 
                         ' Splits the unit's inner height evenly between the sashes. Defaults give
                         ' 15 - 2 * 0.75 - 2 * 0.5 = 12.5; with two sashes each is 6.25.
@@ -558,9 +556,9 @@ Public Class Form1
 
                                 ' Stacks sashes upward by whole sash heights, then adds the raise
                                 ' for the first sash only.
-                                PrintLine(1, "translate ([" + CStr(ThisSashXOrigin) + ", " + CStr(UnitHorizontalCenter + (IDY - 1) * ThisSashYSize + LowerSashOffset) + ", " + CStr(RowNumberZOffset) + "])")
+                                PrintLine(1, "translate ([" + CStr(ThisSashXOrigin) + ", " + CStr(SashAreaYOrigin + (IDY - 1) * ThisSashYSize + LowerSashOffset) + ", " + CStr(RowNumberZOffset) + "])")
                                 PrintLine(1, "cube([" + CStr(ThisSashXSize) + ", " + CStr(ThisSashYSize) + ", " + CStr(SashThickness) + "]);  ")
-                                PrintLine(1, "translate ([" + CStr(FirstAvailableUnitSpace + UnitFrameOinset + SashWidth) + ", " + CStr(UnitHorizontalCenter + SashWidth + (IDY - 1) * ThisSashYSize + LowerSashOffset) + ", " + CStr(RowNumberZOffset) + "])")
+                                PrintLine(1, "translate ([" + CStr(FirstAvailableUnitSpace + UnitFrameInset + SashWidth) + ", " + CStr(SashAreaYOrigin + SashWidth + (IDY - 1) * ThisSashYSize + LowerSashOffset) + ", " + CStr(RowNumberZOffset) + "])")
                                 ' The sash rim is SashWidth wide on every side; the defaults leave
                                 ' a 6.0 by 11.0 glazing hole.
                                 PrintLine(1, "cube([" + CStr(ThisSashXSize - 2 * SashWidth) + ", " + CStr(ThisSashYSize - 2 * SashWidth) + ", " + CStr(SashThickness) + "]); ")
@@ -575,10 +573,10 @@ Public Class Form1
                                 Dim ThisSashOpeningXSize As Decimal
                                 Dim ThisSashOpeningYSize As Decimal
 
-                                ThisSashOpeningXOrigin = FirstAvailableUnitSpace + UnitFrameOinset + SashWidth
+                                ThisSashOpeningXOrigin = FirstAvailableUnitSpace + UnitFrameInset + SashWidth
                                 ' LowerSashOffset is left out here and added only when the mullion
                                 ' coordinates are written.
-                                ThisSashOpeningYOrigin = UnitHorizontalCenter + SashWidth + (IDY - 1) * ThisSashYSize
+                                ThisSashOpeningYOrigin = SashAreaYOrigin + SashWidth + (IDY - 1) * ThisSashYSize
 
                                 ThisSashOpeningXSize = ThisSashXSize - 2 * SashWidth
                                 ThisSashOpeningYSize = ThisSashYSize - 2 * SashWidth
@@ -586,23 +584,23 @@ Public Class Form1
                                 ' Each step covers one pane plus one mullion. With the defaults
                                 ' the sash opening is 6.0 wide, so one 0.6 mullion gives (6.0 -
                                 ' 0.6) / 2 + 0.6 = 3.3.
-                                HorizontalSpaceBetweenSashes = (ThisSashOpeningXSize - NumberOfVerticalMullionsPerSash * MullionWidth) / (NumberOfVerticalMullionsPerSash + 1) + MullionWidth
+                                VerticalMullionSpacing = (ThisSashOpeningXSize - NumberOfVerticalMullionsPerSash * MullionWidth) / (NumberOfVerticalMullionsPerSash + 1) + MullionWidth
                                 ' Same rule vertically: a default opening 11.0 high with one
                                 ' mullion gives (11.0 - 0.6) / 2 + 0.6 = 5.8.
-                                VerticalSpaceBetweenSashes = (ThisSashOpeningYSize - NumberOfHorizontalMullionsPerSash * MullionWidth) / (NumberOfHorizontalMullionsPerSash + 1) + MullionWidth
+                                HorizontalMullionSpacing = (ThisSashOpeningYSize - NumberOfHorizontalMullionsPerSash * MullionWidth) / (NumberOfHorizontalMullionsPerSash + 1) + MullionWidth
 
                                 Dim ThisMullionXOrigin As Decimal
                                 Dim ThisMullionYOrigin As Decimal
-                                ' NextVerticalMullionSpaceRight is a 1 or 0 multiplier on
+                                ' LowerSashRaiseFactor is a 1 or 0 multiplier on
                                 ' LowerSashRaisedBy in the horizontal mullion Y below, so only the
                                 ' first sash's horizontal mullions follow the raise.
-                                Dim NextVerticalMullionSpaceRight As Integer = 1
+                                Dim LowerSashRaiseFactor As Integer = 1
 
                                 ' Every sash starts its horizontal mullion steps one mullion width
                                 ' below the opening, so the first step ends at the top of the first pane.
                                 ThisMullionYOrigin = ThisSashOpeningYOrigin - MullionWidth
                                 If IDY > 1 Then
-                                    NextVerticalMullionSpaceRight = 0
+                                    LowerSashRaiseFactor = 0
                                 End If
                                 LowerSashOffset = LowerSashRaisedBy
 
@@ -614,11 +612,11 @@ Public Class Form1
                                     'Drawing horizontal mullions
 
                                     For idh = 1 To NumberOfHorizontalMullionsPerSash
-                                        ThisMullionYOrigin = ThisMullionYOrigin + VerticalSpaceBetweenSashes
+                                        ThisMullionYOrigin = ThisMullionYOrigin + HorizontalMullionSpacing
                                         ' Format with "STANDARD" rounds this coordinate to two
                                         ' decimals, while the other values go out through CStr at
                                         ' full precision.
-                                        PrintLine(1, "translate ([" + CStr(ThisSashOpeningXOrigin) + ", " + Format(ThisMullionYOrigin + LowerSashOffset * NextVerticalMullionSpaceRight, "STANDARD") + ", " + CStr(RowNumberZOffset) + "])")
+                                        PrintLine(1, "translate ([" + CStr(ThisSashOpeningXOrigin) + ", " + Format(ThisMullionYOrigin + LowerSashOffset * LowerSashRaiseFactor, "STANDARD") + ", " + CStr(RowNumberZOffset) + "])")
                                         PrintLine(1, "cube([" + CStr(ThisSashOpeningXSize) + ", " + CStr(MullionWidth) + ", " + CStr(MullionThickness) + "]);")
                                     Next idh
 
@@ -645,7 +643,7 @@ Public Class Form1
                                         If IDX = 1 Then
                                         End If
 
-                                        ThisMullionXOrigin1 = ThisMullionXOrigin1 + HorizontalSpaceBetweenSashes
+                                        ThisMullionXOrigin1 = ThisMullionXOrigin1 + VerticalMullionSpacing
                                         PrintLine(1, "translate ([" + Format(ThisMullionXOrigin1, "STANDARD") + ", " + CStr(ThisSashOpeningYOrigin + LowerSashOffset) + ", " + CStr(RowNumberZOffset) + "])")
                                         PrintLine(1, "cube([" + CStr(MullionWidth) + ", " + CStr(ThisSashOpeningYSize) + ", " + CStr(MullionThickness) + "]);")
 
@@ -863,7 +861,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub TextBox12_TextChanged(sender As Object, e As EventArgs) Handles Notes.TextChanged
+    Private Sub Notes_TextChanged(sender As Object, e As EventArgs) Handles Notes.TextChanged
 
     End Sub
 
