@@ -404,9 +404,7 @@ Public Class Form1
 
                 'DRAW A WINDOW COLLAR'
                 Dim CollarOverhang As Decimal
-                Dim thisDecimal As Decimal
                 CollarOverhang = 0
-                thisDecimal = 0
 
                 If IncludeWindowCollar = True Then
 
@@ -414,7 +412,6 @@ Public Class Form1
                     PrintLine(1, "//")
                     'DETERMINE THE OVERHANG TO BE ON EACH EDGE'
                     CollarOverhang = -0.03
-                    thisDecimal = -0.03
 
                     ' The collar is a 0.3 thick slab reaching 0.3 past the opening on every side,
                     ' with the opening cut through to WallThickness. A 10 wide opening gives a
@@ -431,10 +428,8 @@ Public Class Form1
 
                     ' SET VALUES FOR DOING THE WINDOW UNITS
                     CollarOverhang = 0
-                    thisDecimal = 0
                 Else
                     CollarOverhang = 0
-                    thisDecimal = 0
                 End If
 
                 ' A frame width at or below 0.01 emits no frame, yet the unit layout below still
@@ -625,12 +620,10 @@ Public Class Form1
                                 LowerSashOffset = LowerSashRaisedBy
                                 If IDY > 1 Then LowerSashOffset = 0
 
-                                Dim ThisMullionXOrigin1 As Decimal
-
                                 ' Starts one mullion width before the opening so the first step
                                 ' ends at the right edge of the first pane. With the defaults the
                                 ' mullion sits 2.7 in from the opening edge.
-                                ThisMullionXOrigin1 = ThisSashOpeningXOrigin - MullionWidth
+                                ThisMullionXOrigin = ThisSashOpeningXOrigin - MullionWidth
 
                                 If NumberOfVerticalMullionsPerSash > 0 Then
                                     PrintLine(1, "")
@@ -640,11 +633,8 @@ Public Class Form1
                                     'Drawing vertical mullion
 
                                     For idverticalmullion = 1 To NumberOfVerticalMullionsPerSash
-                                        If IDX = 1 Then
-                                        End If
-
-                                        ThisMullionXOrigin1 = ThisMullionXOrigin1 + VerticalMullionSpacing
-                                        PrintLine(1, "translate ([" + Format(ThisMullionXOrigin1, "STANDARD") + ", " + CStr(ThisSashOpeningYOrigin + LowerSashOffset) + ", " + CStr(RowNumberZOffset) + "])")
+                                        ThisMullionXOrigin = ThisMullionXOrigin + VerticalMullionSpacing
+                                        PrintLine(1, "translate ([" + Format(ThisMullionXOrigin, "STANDARD") + ", " + CStr(ThisSashOpeningYOrigin + LowerSashOffset) + ", " + CStr(RowNumberZOffset) + "])")
                                         PrintLine(1, "cube([" + CStr(MullionWidth) + ", " + CStr(ThisSashOpeningYSize) + ", " + CStr(MullionThickness) + "]);")
 
                                     Next idverticalmullion
