@@ -48,10 +48,6 @@ Public Class Form1
     Dim ShutterWidth As Decimal
     Dim NumberOfShutterSlats As Integer
 
-    Private Sub Main()
-
-    End Sub
-
     ''' <summary>
     ''' End stops the process at once, so FormClosing handlers do not run.
     ''' </summary>
@@ -83,8 +79,8 @@ Public Class Form1
 
         ' Every field is checked on each click even after a failure, so several message boxes can
         ' appear, and focus ends on the last failing box. Nothing is written unless every check
-        ' passes. ERRORFLAG and ErrorFlag are the same field, as Visual Basic ignores case.
-        ERRORFLAG = False
+        ' passes.
+        ErrorFlag = False
 
         ' If no radio button is checked the type stays Rectangle; otherwise the last checked
         ' button below wins.
@@ -101,12 +97,12 @@ Public Class Form1
             NumberOfWindowUnits = Convert.ToInt32(CDec(TextBox1.Text))
             If NumberOfWindowUnits < 1 Or NumberOfWindowUnits > 5 Then
                 MsgBox("ERROR: Number of WindoeUnits must be between 1 and 5")
-                ERRORFLAG = True
+                ErrorFlag = True
                 TextBox1.Focus()
             End If
         Else
             MsgBox("ERROR: Number Of Window Units value is not numeric.")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox1.Focus()
         End If
 
@@ -116,12 +112,12 @@ Public Class Form1
             NumberOfSashesPerWindow = CInt(TextBox2.Text)
             If NumberOfSashesPerWindow < 1 Or NumberOfSashesPerWindow > 2 Then
                 MsgBox("ERROR: Number of shashes per window must be 1 or 2.")
-                ERRORFLAG = True
+                ErrorFlag = True
                 TextBox2.Focus()
             End If
         Else
             MsgBox("ERROR: Number Of Sashes Per Window value is not numeric.")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox2.Focus()
         End If
 
@@ -129,7 +125,7 @@ Public Class Form1
             WindowFrameThickness = CDec(TextBox3.Text)
         Else
             MsgBox("ERROR: Window Frame Thickness value is not numeric.")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox3.Focus()
         End If
 
@@ -137,7 +133,7 @@ Public Class Form1
             SashThickness = CDec(TextBox4.Text)
         Else
             MsgBox("ERROR: Sash Thickness value is not numeric.")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox4.Focus()
         End If
 
@@ -145,7 +141,7 @@ Public Class Form1
             UpperPedimentOffset = CDec(TextBox5.Text)
         Else
             MsgBox("ERROR: Upper Pediment Offset value is not numeric.")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox5.Focus()
         End If
 
@@ -153,7 +149,7 @@ Public Class Form1
             MullionWidth = CDec(TextBox6.Text)
         Else
             MsgBox("ERROR: Mullion Width value is not numeric.")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox6.Focus()
         End If
 
@@ -161,7 +157,7 @@ Public Class Form1
             NumberOfHorizontalMullionsPerSash = CInt(TextBox7.Text)
         Else
             MsgBox("ERROR: Number Of Horizontal Mullions Per Sash value is not numeric.")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox7.Focus()
         End If
 
@@ -169,7 +165,7 @@ Public Class Form1
             NumberOfVerticalMullionsPerSash = CInt(TextBox8.Text)
         Else
             MsgBox("Number of Vertical Mullions Per Sash is cot numeric")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox8.Focus()
         End If
 
@@ -177,7 +173,7 @@ Public Class Form1
             WindowOpeningHeight = CDec(TextBox9.Text)
         Else
             MsgBox("Window Opening Height is out of range of 1-3")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox9.Focus()
         End If
 
@@ -185,7 +181,7 @@ Public Class Form1
             UpperPedimentHeight = CDec(TextBox10.Text)
         Else
             MsgBox("ERROR: Upper Pediment Height value is not numeric.")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox10.Focus()
         End If
 
@@ -193,7 +189,7 @@ Public Class Form1
             LowerPedimentOffset = CDec(TextBox11.Text)
         Else
             MsgBox("ERROR: Lower Pediment Offset value is not numeric.")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox11.Focus()
         End If
 
@@ -201,7 +197,7 @@ Public Class Form1
             MullionThickness = CDec(TextBox12.Text)
         Else
             MsgBox("ERROR: Mullion Thickness value is not numeric.")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox12.Focus()
         End If
 
@@ -210,7 +206,7 @@ Public Class Form1
             LowerPedimentHeight = CDec(TextBox13.Text)
         Else
             MsgBox("ERROR: Lower Pediment Height value is not numeric.")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox13.Focus()
         End If
 
@@ -218,7 +214,7 @@ Public Class Form1
             WindowOpeningWidth = CDec(TextBox14.Text)
         Else
             MsgBox("ERROR: Window Opening Width value is not numeric.")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox14.Focus()
         End If
 
@@ -226,7 +222,7 @@ Public Class Form1
             UpperPedimentThickness = CDec(TextBox15.Text)
         Else
             MsgBox("ERROR: Upper Pediment Thickness value is not numeric.")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox15.Focus()
         End If
 
@@ -234,7 +230,7 @@ Public Class Form1
             LowerPedimentThickness = CDec(TextBox16.Text)
         Else
             MsgBox("ERROR: Lower Pediment Thickness value is not numeric.")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox16.Focus()
         End If
 
@@ -243,7 +239,7 @@ Public Class Form1
             LowerSashRaisedBy = CDec(TextBox17.Text)
         Else
             MsgBox("ERROR: Lower Sash Raised By value is not numeric.")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox17.Focus()
         End If
 
@@ -251,7 +247,7 @@ Public Class Form1
             WallThickness = CDec(TextBox18.Text)
         Else
             MsgBox("ERROR: Wall Thickness value is not numeric.")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox18.Focus()
         End If
 
@@ -259,7 +255,7 @@ Public Class Form1
             SashWidth = CDec(TextBox19.Text)
         Else
             MsgBox("ERROR: Sash Width value is not numeric.")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox19.Focus()
         End If
 
@@ -267,7 +263,7 @@ Public Class Form1
             WindowFrameWidth = CDec(TextBox20.Text)
         Else
             MsgBox("ERROR: Window Frame Width value is not numeric.")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox20.Focus()
         End If
 
@@ -288,7 +284,7 @@ Public Class Form1
             UnitFrameInset = CDec(TextBox23.Text)
         Else
             MsgBox("ERROR: Window Unit Frame Width value is not numeric.")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox23.Focus()
         End If
 
@@ -308,7 +304,7 @@ Public Class Form1
             UnitThickness = CDec(TextBox24.Text)
         Else
             MsgBox("ERROR: Window Unit Thickness value is not numeric.")
-            ERRORFLAG = True
+            ErrorFlag = True
             TextBox24.Focus()
         End If
 
@@ -356,7 +352,7 @@ Public Class Form1
 
         '******************* END DECLARATIONS *********************************
 
-        If ERRORFLAG = False Then
+        If ErrorFlag = False Then
 
             Notes.Text = ""
             SaveFileDialog1.OverwritePrompt = True
