@@ -269,16 +269,11 @@ Public Class Form1
 
 
         Dim UnitWidth As Decimal
-        Dim UnitOffset As Decimal
         Dim UnitHorizontalOrigin As Decimal
         Dim UnitVerticalOrigin As Decimal
-        Dim UnitWidthAccumulator As Decimal
         Dim UnitFrameInset As Decimal
         Dim UnitThickness As Decimal
-        Dim TotalUnitWidth As Decimal
         Dim FirstAvailableUnitSpace As Decimal
-        Dim AvailableNonFrameSpace As Decimal
-        Dim UnitNonFrameSpace As Decimal
 
         If IsNumeric(TextBox23.Text) = True Then
             UnitFrameInset = CDec(TextBox23.Text)
@@ -290,15 +285,7 @@ Public Class Form1
 
 
         Dim SashAreaYOrigin As Decimal
-        Dim UnitVerticalCenter As Decimal
 
-
-        Dim NonSashWindowUnitWidth As Decimal
-        Dim NonSashWindowUnitHeight As Decimal
-        Dim NonSashWindowUnitOriginX As Decimal
-        Dim NonSashWindowUnitOriginY As Decimal
-
-        Dim HorizontalSpaceBetweenWindowUnits As Decimal
 
         If IsNumeric(TextBox24.Text) = True Then
             UnitThickness = CDec(TextBox24.Text)
@@ -332,23 +319,15 @@ Public Class Form1
         Dim IDX As Integer
         Dim IDY As Integer
 
-        Dim TotalSpaceMinusFrameSpacesAvailableForWindowUnitOriginX As Decimal
-        Dim TotalSpaceMinusFrameSpacesAvailableForWindowUnitOriginY As Decimal
-
-        Dim WindowUnitWidth As Decimal
         Dim TotalSpaceMinusFrameAvailableHorizontalSpace As Decimal
-        Dim TotalSpaceMinusFrameAvailableVerticalSpace As Decimal
 
         Dim VerticalMullionSpacing As Decimal
         Dim HorizontalMullionSpacing As Decimal
         Dim LowerSashOffset As Decimal
 
-        Dim ZOffset As Decimal
         Dim RowNumberZOffset As Decimal
 
         Dim WindowUnitTotalVerticalSpace As Decimal
-        Dim WindowUnitTotalVerticalSpaceUsed As Decimal
-        Dim WindowUnitTotalVerticalSpaceAvailable As Decimal
 
         '******************* END DECLARATIONS *********************************
 
@@ -459,10 +438,10 @@ Public Class Form1
                 UnitHorizontalOrigin = WindowFrameWidth
                 UnitVerticalOrigin = WindowFrameWidth
 
-                TotalSpaceMinusFrameSpacesAvailableForWindowUnitOriginX = WindowOpeningWidth - 2 * WindowFrameWidth
+                TotalSpaceMinusFrameAvailableHorizontalSpace = WindowOpeningWidth - 2 * WindowFrameWidth
                 ' Generation runs only when NumberOfWindowUnits passed the 1 to 5 check, so this
                 ' division never sees zero. Defaults give (10 - 2 * 0.75) / 1 = 8.5.
-                UnitWidth = TotalSpaceMinusFrameSpacesAvailableForWindowUnitOriginX / NumberOfWindowUnits
+                UnitWidth = TotalSpaceMinusFrameAvailableHorizontalSpace / NumberOfWindowUnits
                 WindowUnitTotalVerticalSpace = WindowOpeningHeight - 2 * WindowFrameWidth
                 ' Starts one unit width left of the frame so the increment at the top of each pass
                 ' puts the first unit on the frame edge. With a 0.75 frame and a 4.25 unit width
@@ -754,11 +733,9 @@ Public Class Form1
         Dim ipbuff As String = ""
         Dim thiscontrol As String = ""
         Dim thisval As String = ""
-        Dim textboxsegment As String
         Dim searchchar As String = "|"
         Dim tbname As String = ""
         Dim searchcount As Integer
-        Dim found As Boolean = False
 
         ' On Cancel the name stays *.CFG, which FileExists rejects, so a cancelled dialog loads
         ' nothing.
@@ -790,7 +767,6 @@ Public Class Form1
                 ' The prefix picks the control type and the exact name then picks the box. Names
                 ' with no matching control are ignored.
                 If Mid(thiscontrol, 1, 7) = "TextBox" Then
-                    textboxsegment = "TextBox"
                     For Each c As TextBox In Me.Controls.OfType(Of TextBox)()
                         tbname = c.Name
                         If tbname = thiscontrol Then
@@ -800,7 +776,6 @@ Public Class Form1
                 End If
 
                 If Mid(thiscontrol, 1, 8) = "CheckBox" Then
-                    textboxsegment = "Checkbox"
                     For Each c As CheckBox In Me.Controls.OfType(Of CheckBox)()
                         tbname = c.Name
                         If tbname = thiscontrol Then
