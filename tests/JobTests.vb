@@ -28,7 +28,7 @@ Public Class JobTests
             Assert.Contains("translate ([5.00, 0.75, 0])" & vbCrLf & "cube([4.25, 13.50, 2.50]);", script)
             Assert.Contains("translate ([1.25, 7.50, 0.5])" & vbCrLf & "cube([3.25, 6.25, 1.00]);", script)
             Assert.Contains("translate ([2.58, 2.00, 0])", script)
-            ' The first sash's 4.75 high opening from 2.00 gets its horizontal mullion midway, at 4.075.
+            ' The first sash's 4.75 high opening from 2.00 gets its 0.60 mullion centred, starting at 4.075.
             Assert.Contains("translate ([2.00, 4.08, 0])" & vbCrLf & "cube([1.75, 0.60, 1.20]);", script)
             Assert.Equal(4, script.Split({"//Drawing the Sash #"}, StringSplitOptions.None).Length - 1)
             Assert.Contains("Process completed", d.Notes())
